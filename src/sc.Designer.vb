@@ -1,0 +1,64 @@
+Partial Class sc
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents screenpreview As System.Windows.Forms.PictureBox
+    Friend WithEvents screencap As System.Windows.Forms.Timer
+    Friend WithEvents functiontimer As System.Windows.Forms.Timer
+    Friend WithEvents colortimer As System.Windows.Forms.Timer
+    Friend WithEvents speedtimer As System.Windows.Forms.Timer
+    Friend WithEvents MoreOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutStrobeControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents artist As System.Windows.Forms.TextBox
+    Friend WithEvents song As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents BouncingPic4 As System.Windows.Forms.PictureBox
+    Friend WithEvents BouncingPic3 As System.Windows.Forms.PictureBox
+    Friend WithEvents BouncingPic2 As System.Windows.Forms.PictureBox
+    Friend WithEvents BouncingPic1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents songinfocheck As System.Windows.Forms.Timer
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lasercolorchange As System.Windows.Forms.Timer
+    Friend WithEvents Button50 As System.Windows.Forms.Button
+    Friend WithEvents Button51 As System.Windows.Forms.Button
+    Friend WithEvents fullpic As System.Windows.Forms.PictureBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents functioncheck As System.Windows.Forms.CheckBox
+    Friend WithEvents colorcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents speedcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents autofunctioncheck As System.Windows.Forms.Timer
+    Friend WithEvents autosongid As System.Windows.Forms.Timer
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents Button57 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+
+End Class
