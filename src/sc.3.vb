@@ -21,6 +21,10 @@ Partial Public Class sc
     ''' </summary>
     Public rmedia As String 'social type, whether facebook or twitter
     Public rname As String 'social media name
+    Public flash As Integer 'flash mode, 0 a random colour per key, 1 the colour held while a key is down
+    Public dfmode As String = "X" 'dance floor pattern, "X", "SP" or "DL"
+    Public automatic As Boolean 'automatic show running
+    Public songidtime As Integer = 10000 'milliseconds the song ID stays up
 
     ''' <summary>
     ''' Runs on every selection change. Each texture branch paints all 35 dancefloor panels, Panel1

@@ -1,0 +1,3 @@
+Public Class display
+
+End Class

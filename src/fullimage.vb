@@ -1,0 +1,3 @@
+Public Class fullimage
+
+End Class

@@ -1,0 +1,3 @@
+Public Class message
+
+End Class

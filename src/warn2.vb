@@ -1,0 +1,3 @@
+Public Class warn2
+
+End Class
