@@ -1041,14 +1041,14 @@ Public Class dancefloor
     End Sub
 
     Private Sub FasterToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FasterToolStripMenuItem.Click
-        If sc.TextBox6.Text = "10" Then
+        If sc.TextBox7.Text = "10" Then
         Else
-            sc.TextBox6.Text -= sc.TextBox6.Text
+            sc.TextBox7.Text -= 10
         End If
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox6.Text += sc.TextBox6.Text
+        sc.TextBox7.Text += 10
     End Sub
 
     ''' <summary>
@@ -1058,6 +1058,13 @@ Public Class dancefloor
         sc.functiontimer.Start()
         sc.speedtimer.Start()
         sc.colortimer.Start()
+    End Sub
+
+    Private Sub StopToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopToolStripMenuItem1.Click
+        sc.functiontimer.Stop()
+        sc.speedtimer.Stop()
+        sc.colortimer.Stop()
+        sc.autofunctioncheck.Stop()
     End Sub
 
     Private Sub StrobeToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StrobeToolStripMenuItem1.Click

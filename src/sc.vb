@@ -321,6 +321,7 @@ Partial Public Class sc
             functiontimer.Start()
             colortimer.Start()
             speedtimer.Start()
+            autofunctioncheck.Start()
             Button15.Text = "Stop"
         ElseIf automatic = True Then
             ' Stopping leaves any display opened by automatic mode on screen and running.
@@ -328,6 +329,7 @@ Partial Public Class sc
             functiontimer.Stop()
             colortimer.Stop()
             speedtimer.Stop()
+            autofunctioncheck.Stop()
             Button15.Text = "Start"
         End If
     End Sub

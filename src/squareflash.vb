@@ -224,19 +224,26 @@ Again:
         If sc.TextBox6.Text = "10" Then
             Exit Sub
         Else
-            sc.TextBox6.Text -= sc.TextBox6.Text
+            sc.TextBox6.Text -= 10
         End If
 
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox6.Text += sc.TextBox6.Text
+        sc.TextBox6.Text += 10
     End Sub
 
     Private Sub StartToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem1.Click
         sc.functiontimer.Start()
         sc.speedtimer.Start()
         sc.colortimer.Start()
+    End Sub
+
+    Private Sub StopToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem1.Click
+        sc.functiontimer.Stop()
+        sc.speedtimer.Stop()
+        sc.colortimer.Stop()
+        sc.autofunctioncheck.Stop()
     End Sub
 
     Private Sub StrobeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrobeToolStripMenuItem1.Click

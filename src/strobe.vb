@@ -237,11 +237,11 @@ Public Class strobe
 
     Private Sub FasterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FasterToolStripMenuItem.Click
         If sc.TextBox4.Text = "10" Then Exit Sub
-        sc.TextBox4.Text -= sc.TextBox4.Text
+        sc.TextBox4.Text -= 10
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox4.Text += sc.TextBox4.Text
+        sc.TextBox4.Text += 10
     End Sub
 
     ''' <summary>
@@ -251,6 +251,13 @@ Public Class strobe
         sc.functiontimer.Start()
         sc.speedtimer.Start()
         sc.colortimer.Start()
+    End Sub
+
+    Private Sub StopToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles StopToolStripMenuItem1.Click
+        sc.functiontimer.Stop()
+        sc.speedtimer.Stop()
+        sc.colortimer.Stop()
+        sc.autofunctioncheck.Stop()
     End Sub
 
     Private Sub StrobeToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles StrobeToolStripMenuItem1.Click
