@@ -46,7 +46,7 @@ Public Class JobTests
         F.strobe.Show()
         Click(F.sc.Button12)
         Dim picture As PictureBox = F.strobe.BoucingPic1
-        Assert.True(picture.Visible)
+        Assert.True(picture.Visible And F.strobe.Pic1.Enabled)
         Assert.Same(F.sc.BouncingPic1.Image, picture.Image)
         Dim before As Point = picture.Location
         Tick(F.strobe.Pic1)
