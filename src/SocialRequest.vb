@@ -8,13 +8,13 @@ Public Class SocialRequest
             Label1.Text = "Twitter"
         End If
         Label2.Text = sc.rname
-        Me.Width = Screen.AllScreens(1).Bounds.Width
+        Me.Width = SecondScreen().Bounds.Width
     End Sub
 
     Private Sub slidetimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slidetimer.Tick
         ' Button58 places the banner 100 px above the second display. It slides down 10 px a tick
         ' until its top meets the display's top, then stays up as long as closetimer runs.
-        If Me.Top < Screen.AllScreens(1).Bounds.Top Then
+        If Me.Top < SecondScreen().Bounds.Top Then
             Me.Top += 10
         Else
             slidetimer.Stop()

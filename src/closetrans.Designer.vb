@@ -41,6 +41,7 @@ Partial Class closetrans
         Me.ForeColor = My.MySettings.Default.fgc
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "closetrans"
+        Me.Opacity = 0.1R
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

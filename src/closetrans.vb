@@ -11,7 +11,7 @@ Public Class closetrans
 
     End Sub
 
-    Private Sub closetrans_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub closetrans_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Opacity = 0.1
 
         ' Eight 50 ms steps raise opacity from 0.1 to 0.8, blocking the UI thread about 0.4 s.

@@ -1071,9 +1071,9 @@ Public Class dancefloor
         ' StartPosition must be Manual before Location is set and the form is shown. With any
         ' other setting, Windows Forms positions the form itself and ignores Location.
         strobe.StartPosition = FormStartPosition.Manual
-        ' Index 1 is the second entry in Screen.AllScreens, so this needs at least two displays.
-        ' With one, the index is out of range and the strobe form is not opened.
-        Dim screen2 As Screen = Screen.AllScreens(1)
+        ' SecondScreen is the second entry in Screen.AllScreens, or the only one when a single
+        ' display is attached.
+        Dim screen2 As Screen = SecondScreen()
         ' Places the form 100 pixels right and down from the top-left corner of that display.
         strobe.Location = screen2.Bounds.Location + New Point(100, 100)
         strobe.Show()
@@ -1084,8 +1084,8 @@ Public Class dancefloor
     Private Sub SquareFlashToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SquareFlashToolStripMenuItem.Click
         ' Same placement rule as the strobe item: Manual first, then Location, then Show.
         squareflash.StartPosition = FormStartPosition.Manual
-        ' Needs a second display for the same reason as the strobe item.
-        Dim screen2 As Screen = Screen.AllScreens(1)
+        ' The same display as the strobe item.
+        Dim screen2 As Screen = SecondScreen()
         squareflash.Location = screen2.Bounds.Location + New Point(100, 100)
         squareflash.Show()
         Me.Close()

@@ -98,7 +98,7 @@ Partial Public Class sc
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fullpic.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         fullpic.ImageLocation = OpenFileDialog1.FileName
         ' Both pictures take the same path, so the preview here and the full-screen image show the
         ' same file.
@@ -108,9 +108,9 @@ Partial Public Class sc
 
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         fullimage.StartPosition = FormStartPosition.Manual
-        ' Index 1 is the second entry in Screen.AllScreens, so at least two monitors must be
-        ' attached when this runs.
-        Dim second As Screen = Screen.AllScreens(1)
+        ' SecondScreen is the second entry in Screen.AllScreens, or the only one when a single
+        ' monitor is attached.
+        Dim second As Screen = SecondScreen()
         ' Manual start position lets this location apply. The window's top-left lands 100 px right
         ' and 100 px down from the second screen's top-left corner, e.g. a screen at (1920, 0)
         ' gives (2020, 100).

@@ -232,15 +232,14 @@ Partial Public Class sc
 
     ''' <summary>
     ''' Opens the request window positioned against the second display rather than the one this
-    ''' console is on.
+    ''' console is on, unless that is the only one.
     ''' </summary>
     Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         '"Request" button, used to show the social media request control
         SocialRequest.StartPosition = FormStartPosition.Manual
-        ' Needs at least two displays. With only one attached, AllScreens(1) throws
-        ' IndexOutOfRangeException before the window is shown. Index 1 is simply the second
-        ' display in the order the system reports them.
-        Dim targetScreen As Screen = Screen.AllScreens(1)
+        ' SecondScreen is simply the second display in the order the system reports them, or
+        ' the only one when a single display is attached.
+        Dim targetScreen As Screen = SecondScreen()
         ' Offsets the screen's top-left corner 100 pixels upward. For example, bounds starting at
         ' (1920, 0) place the form at (1920, -100), so its top edge begins above that screen.
         ' StartPosition must already be Manual at this point, or Windows Forms ignores Location

@@ -9,10 +9,10 @@ Partial Public Class sc
 
     Private Sub sc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         display.StartPosition = FormStartPosition.Manual
-        ' AllScreens(1) is the second monitor, and with only one screen attached it throws.
+        ' SecondScreen is the second monitor, or the only one when a single screen is attached.
         ' Bounds.Location is in virtual-screen coordinates, so the 100, 100 offset is measured
         ' from that monitor's top-left corner.
-        Dim s2 As Screen = Screen.AllScreens(1)
+        Dim s2 As Screen = SecondScreen()
         display.Location = s2.Bounds.Location + New Point(100, 100)
         display.Show()
         ' This runs after display is shown, so warn2 stays up until the output window exists.
@@ -25,42 +25,42 @@ Partial Public Class sc
     End Sub
 
     Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel1.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel2.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel2.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel3.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel4.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel5.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel6.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel6.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel7.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel7.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub Panel8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel8.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Panel8.BackColor = ColorDialog1.Color
     End Sub
 
@@ -75,14 +75,16 @@ Partial Public Class sc
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         strobe.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = Screen.AllScreens(1)
+        Dim s2 As Screen = SecondScreen()
         strobe.Location = s2.Bounds.Location + New Point(100, 100)
         strobe.Show()
     End Sub
 
     Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
-        ' The text converts implicitly to whole milliseconds. Empty or non-numeric text throws,
-        ' and 0 or less is rejected by Timer.Interval. speedtimer_Tick also writes this box.
+        ' The text converts implicitly to whole milliseconds. Empty or non-numeric text, or less
+        ' than 1, which Timer.Interval rejects, leaves the interval as it was while the box is
+        ' being typed in. speedtimer_Tick also writes this box.
+        If Not IsNumeric(TextBox4.Text) OrElse TextBox4.Text < 1 Then Exit Sub
         strobe.strobetimer.Interval = TextBox4.Text
     End Sub
 
@@ -117,7 +119,7 @@ Partial Public Class sc
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
         message.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = Screen.AllScreens(1)
+        Dim s2 As Screen = SecondScreen()
         message.Location = s2.Bounds.Location + New Point(100, 100)
         message.Show()
 
@@ -134,12 +136,13 @@ Partial Public Class sc
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
         ' Same conversion rules as TextBox4. speedtimer_Tick also writes this box.
+        If Not IsNumeric(TextBox6.Text) OrElse TextBox6.Text < 1 Then Exit Sub
         squareflash.squaretimer.Interval = TextBox6.Text
     End Sub
 
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         squareflash.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = Screen.AllScreens(1)
+        Dim s2 As Screen = SecondScreen()
         squareflash.Location = s2.Bounds.Location + New Point(100, 100)
         squareflash.Show()
     End Sub
@@ -200,7 +203,7 @@ Partial Public Class sc
             dancefloor.Panel35.BackColor = Panel2.BackColor
         End If
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim s3 As Screen = Screen.AllScreens(1)
+        Dim s3 As Screen = SecondScreen()
         dancefloor.Location = s3.Bounds.Location + New Point(100, 100)
         dancefloor.Show()
     End Sub
@@ -231,7 +234,10 @@ Partial Public Class sc
         ' This runs on every tick, so the preview keeps following the layout when the window is
         ' resized. The preview's width ends 20 px short of TabControl1, and the tab control then
         ' takes the preview's height.
+        ' The capture it replaces is disposed, so each tick frees the last one's bitmap.
+        Dim lastcapture As Image = screenpreview.Image
         screenpreview.Image = CaptureScreen()
+        If lastcapture IsNot Nothing Then lastcapture.Dispose()
         screenpreview.Width = TabControl1.Location.X - 20
         screenpreview.Top = Panel1.Location.Y + 36
         screenpreview.Height = Label5.Location.Y - 70
@@ -346,13 +352,13 @@ Partial Public Class sc
         ' Displays opened earlier are neither stopped nor closed, so several may run at once.
         If previous = 1 Then
             strobe.StartPosition = FormStartPosition.Manual
-            Dim s2 As Screen = Screen.AllScreens(1)
+            Dim s2 As Screen = SecondScreen()
             strobe.Location = s2.Bounds.Location + New Point(100, 100)
             strobe.Show()
             strobe.strobetimer.Start()
         ElseIf previous = 2 Then
             squareflash.StartPosition = FormStartPosition.Manual
-            Dim s3 As Screen = Screen.AllScreens(1)
+            Dim s3 As Screen = SecondScreen()
             squareflash.Location = s3.Bounds.Location + New Point(100, 100)
             squareflash.Show()
             squareflash.squaretimer.Start()
@@ -371,7 +377,7 @@ Partial Public Class sc
             ' Only dfmode changes on this path. The X-pattern panel colours are painted by
             ' Button29, not here.
             dancefloor.StartPosition = FormStartPosition.Manual
-            Dim s4 As Screen = Screen.AllScreens(1)
+            Dim s4 As Screen = SecondScreen()
             dancefloor.Location = s4.Bounds.Location + New Point(100, 100)
             dancefloor.Show()
             dancefloor.Timer1.Start()
@@ -473,16 +479,19 @@ Partial Public Class sc
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' The text is in seconds and the timer takes milliseconds, so "2.5" gives 2500. CDbl
-        ' parses with the current culture. Empty or non-numeric text throws, and a result that
-        ' rounds to 0 or below is rejected by Timer.Interval.
+        ' parses with the current culture. Empty or non-numeric text, or a result below 1 that
+        ' Timer.Interval rejects, leaves the interval as it was while the box is being typed in.
+        If Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) * 1000 < 1 Then Exit Sub
         functiontimer.Interval = CDbl(TextBox1.Text) * 1000
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+        If Not IsNumeric(TextBox2.Text) OrElse CDbl(TextBox2.Text) * 1000 < 1 Then Exit Sub
         colortimer.Interval = CDbl(TextBox2.Text) * 1000
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
+        If Not IsNumeric(TextBox3.Text) OrElse CDbl(TextBox3.Text) * 1000 < 1 Then Exit Sub
         speedtimer.Interval = CDbl(TextBox3.Text) * 1000
     End Sub
 
@@ -496,6 +505,7 @@ Partial Public Class sc
 
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
         ' Same conversion rules as TextBox4. speedtimer_Tick also writes this box.
+        If Not IsNumeric(TextBox7.Text) OrElse TextBox7.Text < 1 Then Exit Sub
         dancefloor.Timer1.Interval = TextBox7.Text
     End Sub
 
@@ -513,30 +523,30 @@ Partial Public Class sc
 
 
     Private Sub album_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles album.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         album.ImageLocation = OpenFileDialog1.FileName
     End Sub
 
     Private Sub BouncingPic1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic1.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         BouncingPic1.ImageLocation = OpenFileDialog1.FileName
         strobe.BoucingPic1.ImageLocation = OpenFileDialog1.FileName
     End Sub
 
     Private Sub BouncingPic2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic2.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         BouncingPic2.ImageLocation = OpenFileDialog1.FileName
         strobe.BouncingPic2.ImageLocation = OpenFileDialog1.FileName
     End Sub
 
     Private Sub BouncingPic3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic3.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         BouncingPic3.ImageLocation = OpenFileDialog1.FileName
         strobe.BouncingPic3.ImageLocation = OpenFileDialog1.FileName
     End Sub
 
     Private Sub BouncingPic4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic4.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         BouncingPic4.ImageLocation = OpenFileDialog1.FileName
         strobe.BouncingPic4.ImageLocation = OpenFileDialog1.FileName
     End Sub

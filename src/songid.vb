@@ -26,8 +26,8 @@ Public Class songid
         Dim StartY As Integer = display.Height - 132
 
         Me.StartPosition = FormStartPosition.Manual
-        ' Requires at least two screens; with one, AllScreens(1) throws.
-        Me.Location = Screen.AllScreens(1).Bounds.Location + New Point(StartX, StartY)
+        ' The second screen, or the only one when a single screen is attached.
+        Me.Location = SecondScreen().Bounds.Location + New Point(StartX, StartY)
         Me.Opacity = 0.1
         For i As Integer = 10 To 90 Step 10
             Me.Opacity = (i / 100) ' set the opacity level

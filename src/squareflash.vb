@@ -79,9 +79,9 @@ Again:
         If message.Visible Then
             message.Close()
         End If
-        ' The text is converted to Integer implicitly. Non-numeric text throws, and Interval
-        ' rejects zero or negative values.
-        squaretimer.Interval = sc.TextBox6.Text
+        ' The text is converted to Integer implicitly. Non-numeric text, or less than 1, which
+        ' Interval rejects, keeps the interval the timer has.
+        If IsNumeric(sc.TextBox6.Text) AndAlso sc.TextBox6.Text >= 1 Then squaretimer.Interval = sc.TextBox6.Text
     End Sub
 
     ''' <summary>
@@ -248,9 +248,8 @@ Again:
 
     Private Sub StrobeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrobeToolStripMenuItem1.Click
         strobe.StartPosition = FormStartPosition.Manual
-        ' Index 1 is the second monitor. With a single monitor this throws before the window is
-        ' shown or this form is closed.
-        Dim screenspot As Screen = Screen.AllScreens(1)
+        ' SecondScreen is the second monitor, or the only one when a single monitor is attached.
+        Dim screenspot As Screen = SecondScreen()
         ' StartPosition must be Manual before Show, or this Location is ignored.
         strobe.Location = screenspot.Bounds.Location + New Point(100, 100)
         strobe.Show()
@@ -265,7 +264,7 @@ Again:
 
     Private Sub DanceFlooreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanceFlooreToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim screenspot As Screen = Screen.AllScreens(1)
+        Dim screenspot As Screen = SecondScreen()
         dancefloor.Location = screenspot.Bounds.Location + New Point(100, 100)
         dancefloor.Show()
         Me.Close()

@@ -30,7 +30,10 @@ Public Class strobe
             If clr = 8 Then Me.BackColor = sc.Panel8.BackColor
         End If
         If sc.flash = 0 Then
-            If e.KeyCode = Keys.B Then Me.BackColor = Color.Black
+            If e.KeyCode = Keys.B Then
+                Me.BackColor = Color.Black
+                Exit Sub
+            End If
             Dim ix As Random = New Random()
             If sc.flash = 0 Then
                 Dim iy As Integer
@@ -268,9 +271,9 @@ Public Class strobe
 
     Private Sub SquareFlashToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SquareFlashToolStripMenuItem.Click
         squareflash.StartPosition = FormStartPosition.Manual
-        ' This local sc hides the form-level sc within this method. AllScreens(1) is the second
-        ' monitor and needs at least two screens, otherwise the index is out of range.
-        Dim sc As Screen = Screen.AllScreens(1)
+        ' This local sc hides the form-level sc within this method. SecondScreen is the second
+        ' monitor, or the only one when a single screen is attached.
+        Dim sc As Screen = SecondScreen()
         ' Places the window 100 px right and down from the second screen's top-left corner.
         squareflash.Location = sc.Bounds.Location + New Point(100, 100)
         squareflash.Show()
@@ -281,7 +284,7 @@ Public Class strobe
 
     Private Sub DanceFlooreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanceFlooreToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim sc As Screen = Screen.AllScreens(1)
+        Dim sc As Screen = SecondScreen()
         dancefloor.Location = sc.Bounds.Location + New Point(100, 100)
         dancefloor.Show()
         Me.Close()

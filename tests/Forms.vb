@@ -23,6 +23,21 @@ Public MustInherit Class FormsTest
         Raise(timer, "OnTick")
     End Sub
 
+    ''' <summary>
+    ''' Clicks a target that opens a modal dialog, and cancels the dialog as its Cancel button would.
+    ''' </summary>
+    Protected Shared Sub ClickAndCancel(ByVal target As Object)
+        Using cancel As New Timer With {.Interval = 100}
+            AddHandler cancel.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If open.Modal Then open.DialogResult = DialogResult.Cancel
+                                        Next
+                                    End Sub
+            cancel.Start()
+            Click(target)
+        End Using
+    End Sub
+
     Protected Shared ReadOnly Second As Rectangle = Screen.AllScreens(1).Bounds
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -13,6 +13,9 @@ Public Class JobTests
         Click(F.sc.Button3)
         Assert.Equal(New Color() {Color.Red, Color.Blue, Color.White, Color.DarkRed, Color.DarkBlue, Color.Black, Color.Red, Color.Blue}, Palette())
         Assert.Equal(Color.Red, F.dancefloor.Panel1.BackColor)
+        F.sc.ColorDialog1.Color = Color.Green
+        ClickAndCancel(F.sc.Panel3)
+        Assert.Equal(Color.White, F.sc.Panel3.BackColor)
     End Sub
 
     <Fact>
@@ -24,6 +27,8 @@ Public Class JobTests
         F.sc.TextBox4.Text = "150"
         Click(F.sc.Button17)
         Assert.True(F.strobe.strobetimer.Enabled)
+        Assert.Equal(150, F.strobe.strobetimer.Interval)
+        F.sc.TextBox4.Text = ""
         Assert.Equal(150, F.strobe.strobetimer.Interval)
         Tick(F.strobe.strobetimer)
         Assert.Contains(F.strobe.BackColor, Palette())
@@ -125,6 +130,10 @@ Public Class JobTests
 
     <Fact>
     Public Sub SongIdCopiesTheSongAndClosesAfterItsTime()
+        Dim art As String = IO.Path.GetTempFileName()
+        F.sc.album.ImageLocation = art
+        ClickAndCancel(F.sc.album)
+        Assert.Equal(art, F.sc.album.ImageLocation)
         F.sc.song.Text = "Song"
         F.sc.artist.Text = "Artist"
         F.sc.songidtime = 3000

@@ -92,6 +92,9 @@ Public Class RuleTests
         F.sc.TextBox2.Text = "4"
         F.sc.TextBox3.Text = "6"
         Assert.Equal({3000, 4000, 6000}, {F.sc.functiontimer.Interval, F.sc.colortimer.Interval, F.sc.speedtimer.Interval})
+        F.sc.TextBox1.Text = "0"
+        F.sc.TextBox1.Text = "0.5"
+        Assert.Equal(500, F.sc.functiontimer.Interval)
     End Sub
 
     <Fact>
