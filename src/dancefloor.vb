@@ -1041,14 +1041,14 @@ Public Class dancefloor
     End Sub
 
     Private Sub FasterToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FasterToolStripMenuItem.Click
-        If sc.TextBox7.Text = "10" Then
+        If sc.TextBox7.Text = "10" OrElse Not IsNumeric(sc.TextBox7.Text) Then
         Else
             sc.TextBox7.Text -= 10
         End If
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox7.Text += 10
+        If IsNumeric(sc.TextBox7.Text) Then sc.TextBox7.Text += 10
     End Sub
 
     ''' <summary>

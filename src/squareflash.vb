@@ -221,7 +221,7 @@ Again:
     ''' does not retime the running timer.
     ''' </summary>
     Private Sub FasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FasterToolStripMenuItem.Click
-        If sc.TextBox6.Text = "10" Then
+        If sc.TextBox6.Text = "10" OrElse Not IsNumeric(sc.TextBox6.Text) Then
             Exit Sub
         Else
             sc.TextBox6.Text -= 10
@@ -230,7 +230,7 @@ Again:
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox6.Text += 10
+        If IsNumeric(sc.TextBox6.Text) Then sc.TextBox6.Text += 10
     End Sub
 
     Private Sub StartToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem1.Click

@@ -239,12 +239,12 @@ Public Class strobe
     End Sub
 
     Private Sub FasterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FasterToolStripMenuItem.Click
-        If sc.TextBox4.Text = "10" Then Exit Sub
+        If sc.TextBox4.Text = "10" OrElse Not IsNumeric(sc.TextBox4.Text) Then Exit Sub
         sc.TextBox4.Text -= 10
     End Sub
 
     Private Sub SlowerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SlowerToolStripMenuItem.Click
-        sc.TextBox4.Text += 10
+        If IsNumeric(sc.TextBox4.Text) Then sc.TextBox4.Text += 10
     End Sub
 
     ''' <summary>

@@ -15,6 +15,10 @@ Public Class MendTests
         box.Text = "10"
         Click(faster)
         Assert.Equal("10", box.Text)
+        box.Text = ""
+        Click(faster)
+        Click(slower)
+        Assert.Equal("", box.Text)
     End Sub
 
     <Fact>
