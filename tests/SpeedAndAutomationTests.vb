@@ -2,7 +2,7 @@
 ''' The effect windows' hidden menus (Faster Ctrl+Right, Slower Ctrl+Left, Automation Start
 ''' Ctrl+Alt+Up and Stop Ctrl+Alt+Down) and the automatic show's check boxes.
 ''' </summary>
-Public Class MendTests
+Public Class SpeedAndAutomationTests
     Inherits FormsTest
 
     Private Shared Sub StepsTenWithAFloorAtTen(ByVal faster As ToolStripItem, ByVal slower As ToolStripItem, ByVal box As TextBox)
