@@ -44,7 +44,7 @@ Partial Class dancefloor
         Me.FunctionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StrobeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SquareFlashToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DanceFlooreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DanceFloorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DiagonalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -208,7 +208,7 @@ Partial Class dancefloor
         '
         'FunctionsToolStripMenuItem
         '
-        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFlooreToolStripMenuItem})
+        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFloorToolStripMenuItem})
         Me.FunctionsToolStripMenuItem.Name = "FunctionsToolStripMenuItem"
         Me.FunctionsToolStripMenuItem.Size = New System.Drawing.Size(71, 20)
         Me.FunctionsToolStripMenuItem.Text = "Functions"
@@ -227,12 +227,12 @@ Partial Class dancefloor
         Me.SquareFlashToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
         Me.SquareFlashToolStripMenuItem.Text = "SquareFlash"
         '
-        'DanceFlooreToolStripMenuItem
+        'DanceFloorToolStripMenuItem
         '
-        Me.DanceFlooreToolStripMenuItem.Name = "DanceFlooreToolStripMenuItem"
-        Me.DanceFlooreToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
-        Me.DanceFlooreToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
-        Me.DanceFlooreToolStripMenuItem.Text = "DanceFloor"
+        Me.DanceFloorToolStripMenuItem.Name = "DanceFloorToolStripMenuItem"
+        Me.DanceFloorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
+        Me.DanceFloorToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.DanceFloorToolStripMenuItem.Text = "DanceFloor"
         '
         'ModeToolStripMenuItem
         '
@@ -723,7 +723,7 @@ Partial Class dancefloor
     Friend WithEvents FunctionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StrobeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SquareFlashToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DanceFlooreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DanceFloorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiagonalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

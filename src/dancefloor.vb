@@ -1091,7 +1091,7 @@ Public Class dancefloor
         Me.Close()
     End Sub
 
-    Private Sub DanceFlooreToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DanceFlooreToolStripMenuItem.Click
+    Private Sub DanceFloorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DanceFloorToolStripMenuItem.Click
         ' Keeps this form up and closes the other two output forms, so only the dance floor
         ' remains.
         Me.Show()

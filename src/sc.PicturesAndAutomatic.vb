@@ -97,7 +97,7 @@ Partial Public Class sc
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fullpic.Click
+    Private Sub fullpic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fullpic.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         fullpic.ImageLocation = OpenFileDialog1.FileName
         ' Both pictures take the same path, so the preview here and the full-screen image show the

@@ -530,7 +530,7 @@ Partial Public Class sc
     Private Sub BouncingPic1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic1.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         BouncingPic1.ImageLocation = OpenFileDialog1.FileName
-        strobe.BoucingPic1.ImageLocation = OpenFileDialog1.FileName
+        strobe.BouncingPic1.ImageLocation = OpenFileDialog1.FileName
     End Sub
 
     Private Sub BouncingPic2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BouncingPic2.Click
@@ -554,12 +554,12 @@ Partial Public Class sc
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         ' The preview's loaded Image is copied rather than its path. Pic1 starts here and is
         ' stopped again by Button39, which also hides the picture.
-        strobe.BoucingPic1.Visible = True
-        strobe.BoucingPic1.Image = BouncingPic1.Image
+        strobe.BouncingPic1.Visible = True
+        strobe.BouncingPic1.Image = BouncingPic1.Image
         strobe.Pic1.Start()
     End Sub
     Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
-        strobe.BoucingPic1.Visible = False
+        strobe.BouncingPic1.Visible = False
         strobe.Pic1.Stop()
     End Sub
 End Class

@@ -45,7 +45,7 @@ Partial Class squareflash
         Me.FunctionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StrobeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SquareFlashToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.DanceFlooreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DanceFloorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -179,7 +179,7 @@ Partial Class squareflash
         '
         'FunctionsToolStripMenuItem
         '
-        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFlooreToolStripMenuItem})
+        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFloorToolStripMenuItem})
         Me.FunctionsToolStripMenuItem.Name = "FunctionsToolStripMenuItem"
         Me.FunctionsToolStripMenuItem.Size = New System.Drawing.Size(71, 20)
         Me.FunctionsToolStripMenuItem.Text = "Functions"
@@ -198,12 +198,12 @@ Partial Class squareflash
         Me.SquareFlashToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
         Me.SquareFlashToolStripMenuItem.Text = "SquareFlash"
         '
-        'DanceFlooreToolStripMenuItem
+        'DanceFloorToolStripMenuItem
         '
-        Me.DanceFlooreToolStripMenuItem.Name = "DanceFlooreToolStripMenuItem"
-        Me.DanceFlooreToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
-        Me.DanceFlooreToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
-        Me.DanceFlooreToolStripMenuItem.Text = "DanceFloor"
+        Me.DanceFloorToolStripMenuItem.Name = "DanceFloorToolStripMenuItem"
+        Me.DanceFloorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
+        Me.DanceFloorToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.DanceFloorToolStripMenuItem.Text = "DanceFloor"
         '
         'squareflash
         '
@@ -247,5 +247,5 @@ Partial Class squareflash
     Friend WithEvents FunctionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StrobeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SquareFlashToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DanceFlooreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DanceFloorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

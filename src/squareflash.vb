@@ -262,7 +262,7 @@ Again:
         strobe.Close()
     End Sub
 
-    Private Sub DanceFlooreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanceFlooreToolStripMenuItem.Click
+    Private Sub DanceFloorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanceFloorToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
         Dim screenspot As Screen = SecondScreen()
         dancefloor.Location = screenspot.Bounds.Location + New Point(100, 100)

@@ -30,7 +30,7 @@ Partial Class strobe
         Me.artist = New System.Windows.Forms.Label()
         Me.song = New System.Windows.Forms.Label()
         Me.sidtimer = New System.Windows.Forms.Timer(Me.components)
-        Me.BoucingPic1 = New System.Windows.Forms.PictureBox()
+        Me.BouncingPic1 = New System.Windows.Forms.PictureBox()
         Me.BouncingPic2 = New System.Windows.Forms.PictureBox()
         Me.BouncingPic3 = New System.Windows.Forms.PictureBox()
         Me.BouncingPic4 = New System.Windows.Forms.PictureBox()
@@ -57,12 +57,12 @@ Partial Class strobe
         Me.FunctionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StrobeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SquareFlashToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DanceFlooreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DanceFloorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FlashModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.songid.SuspendLayout()
         CType(Me.album, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoucingPic1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BouncingPic1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BouncingPic2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BouncingPic3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BouncingPic4, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -121,16 +121,16 @@ Partial Class strobe
         '
         Me.sidtimer.Interval = 10000
         '
-        'BoucingPic1
+        'BouncingPic1
         '
-        Me.BoucingPic1.Image = My.Resources.Resources.SC8_BI1
-        Me.BoucingPic1.Location = New System.Drawing.Point(68, 12)
-        Me.BoucingPic1.Name = "BoucingPic1"
-        Me.BoucingPic1.Size = New System.Drawing.Size(200, 200)
-        Me.BoucingPic1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.BoucingPic1.TabIndex = 1
-        Me.BoucingPic1.TabStop = False
-        Me.BoucingPic1.Visible = False
+        Me.BouncingPic1.Image = My.Resources.Resources.SC8_BI1
+        Me.BouncingPic1.Location = New System.Drawing.Point(68, 12)
+        Me.BouncingPic1.Name = "BouncingPic1"
+        Me.BouncingPic1.Size = New System.Drawing.Size(200, 200)
+        Me.BouncingPic1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.BouncingPic1.TabIndex = 1
+        Me.BouncingPic1.TabStop = False
+        Me.BouncingPic1.Visible = False
         '
         'BouncingPic2
         '
@@ -284,7 +284,7 @@ Partial Class strobe
         '
         'FunctionsToolStripMenuItem
         '
-        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFlooreToolStripMenuItem})
+        Me.FunctionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrobeToolStripMenuItem1, Me.SquareFlashToolStripMenuItem, Me.DanceFloorToolStripMenuItem})
         Me.FunctionsToolStripMenuItem.Name = "FunctionsToolStripMenuItem"
         Me.FunctionsToolStripMenuItem.Size = New System.Drawing.Size(71, 20)
         Me.FunctionsToolStripMenuItem.Text = "Functions"
@@ -303,12 +303,12 @@ Partial Class strobe
         Me.SquareFlashToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
         Me.SquareFlashToolStripMenuItem.Text = "SquareFlash"
         '
-        'DanceFlooreToolStripMenuItem
+        'DanceFloorToolStripMenuItem
         '
-        Me.DanceFlooreToolStripMenuItem.Name = "DanceFlooreToolStripMenuItem"
-        Me.DanceFlooreToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
-        Me.DanceFlooreToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
-        Me.DanceFlooreToolStripMenuItem.Text = "DanceFloor"
+        Me.DanceFloorToolStripMenuItem.Name = "DanceFloorToolStripMenuItem"
+        Me.DanceFloorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
+        Me.DanceFloorToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.DanceFloorToolStripMenuItem.Text = "DanceFloor"
         '
         'FlashModeToolStripMenuItem
         '
@@ -335,7 +335,7 @@ Partial Class strobe
         Me.Controls.Add(Me.BouncingPic4)
         Me.Controls.Add(Me.BouncingPic3)
         Me.Controls.Add(Me.BouncingPic2)
-        Me.Controls.Add(Me.BoucingPic1)
+        Me.Controls.Add(Me.BouncingPic1)
         Me.Controls.Add(Me.songid)
         Me.ForeColor = System.Drawing.Color.White
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -348,7 +348,7 @@ Partial Class strobe
         Me.songid.ResumeLayout(False)
         Me.songid.PerformLayout()
         CType(Me.album, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoucingPic1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BouncingPic1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BouncingPic2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BouncingPic3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BouncingPic4, System.ComponentModel.ISupportInitialize).EndInit()
@@ -364,7 +364,7 @@ Partial Class strobe
     Friend WithEvents artist As System.Windows.Forms.Label
     Friend WithEvents song As System.Windows.Forms.Label
     Friend WithEvents sidtimer As System.Windows.Forms.Timer
-    Friend WithEvents BoucingPic1 As System.Windows.Forms.PictureBox
+    Friend WithEvents BouncingPic1 As System.Windows.Forms.PictureBox
     Friend WithEvents BouncingPic2 As System.Windows.Forms.PictureBox
     Friend WithEvents BouncingPic3 As System.Windows.Forms.PictureBox
     Friend WithEvents BouncingPic4 As System.Windows.Forms.PictureBox
@@ -391,7 +391,7 @@ Partial Class strobe
     Friend WithEvents FunctionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StrobeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SquareFlashToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DanceFlooreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DanceFloorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FlashModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

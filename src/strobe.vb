@@ -91,11 +91,11 @@ Public Class strobe
 
     Private Sub Pic1_Tick(sender As Object, e As EventArgs) Handles Pic1.Tick
         Dim q1, q2 As Integer
-        q1 = BoucingPic1.Location.X + BoucingPic1.Width
-        q2 = BoucingPic1.Location.X
+        q1 = BouncingPic1.Location.X + BouncingPic1.Width
+        q2 = BouncingPic1.Location.X
         Dim r1, r2 As Integer
-        r1 = BoucingPic1.Location.Y + BoucingPic1.Height
-        r2 = BoucingPic1.Location.Y
+        r1 = BouncingPic1.Location.Y + BouncingPic1.Height
+        r2 = BouncingPic1.Location.Y
         ' Tests the position after the next step against a 10 px margin and reverses before
         ' moving. With an 800 px form, a 200 px picture at X 585 and a step of 10, 795 >= 790
         ' flips the step, so it moves to 575.
@@ -103,8 +103,8 @@ Public Class strobe
         If (q2 + p1x <= 10) Then p1x = -p1x
         If (r1 + p1y >= Me.Height - 10) Then p1y = -p1y
         If (r2 + p1y <= 10) Then p1y = -p1y
-        BoucingPic1.Left = BoucingPic1.Left + p1x
-        BoucingPic1.Top = BoucingPic1.Top + p1y
+        BouncingPic1.Left = BouncingPic1.Left + p1x
+        BouncingPic1.Top = BouncingPic1.Top + p1y
     End Sub
 
     Private Sub Pic2_Tick(sender As Object, e As EventArgs) Handles Pic2.Tick
@@ -282,7 +282,7 @@ Public Class strobe
         Me.Close()
     End Sub
 
-    Private Sub DanceFlooreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanceFlooreToolStripMenuItem.Click
+    Private Sub DanceFloorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanceFloorToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
         Dim sc As Screen = SecondScreen()
         dancefloor.Location = sc.Bounds.Location + New Point(100, 100)

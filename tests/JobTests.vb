@@ -50,7 +50,7 @@ Public Class JobTests
     Public Sub BouncingPictureStartsMovesAndStops()
         F.strobe.Show()
         Click(F.sc.Button12)
-        Dim picture As PictureBox = F.strobe.BoucingPic1
+        Dim picture As PictureBox = F.strobe.BouncingPic1
         Assert.True(picture.Visible And F.strobe.Pic1.Enabled)
         Assert.Same(F.sc.BouncingPic1.Image, picture.Image)
         Dim before As Point = picture.Location

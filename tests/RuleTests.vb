@@ -113,7 +113,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub BouncingPictureTurnsAtTheEdge()
-        Dim picture As PictureBox = F.strobe.BoucingPic1
+        Dim picture As PictureBox = F.strobe.BouncingPic1
         picture.Location = New Point(F.strobe.Width - 10 - picture.Width - 5, 50)
         Dim start As Point = picture.Location
         Tick(F.strobe.Pic1)
