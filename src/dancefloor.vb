@@ -1073,9 +1073,8 @@ Public Class dancefloor
         strobe.StartPosition = FormStartPosition.Manual
         ' SecondScreen is the second entry in Screen.AllScreens, or the only one when a single
         ' display is attached.
-        Dim screen2 As Screen = SecondScreen()
         ' Places the form 100 pixels right and down from the top-left corner of that display.
-        strobe.Location = screen2.Bounds.Location + New Point(100, 100)
+        strobe.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         strobe.Show()
         ' The new form is shown before this one closes, so the output switches without a gap.
         Me.Close()
@@ -1085,8 +1084,7 @@ Public Class dancefloor
         ' Same placement rule as the strobe item: Manual first, then Location, then Show.
         squareflash.StartPosition = FormStartPosition.Manual
         ' The same display as the strobe item.
-        Dim screen2 As Screen = SecondScreen()
-        squareflash.Location = screen2.Bounds.Location + New Point(100, 100)
+        squareflash.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         squareflash.Show()
         Me.Close()
     End Sub

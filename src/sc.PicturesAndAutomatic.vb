@@ -110,11 +110,10 @@ Partial Public Class sc
         fullimage.StartPosition = FormStartPosition.Manual
         ' SecondScreen is the second entry in Screen.AllScreens, or the only one when a single
         ' monitor is attached.
-        Dim second As Screen = SecondScreen()
         ' Manual start position lets this location apply. The window's top-left lands 100 px right
         ' and 100 px down from the second screen's top-left corner, e.g. a screen at (1920, 0)
         ' gives (2020, 100).
-        fullimage.Location = second.Bounds.Location + New Point(100, 100)
+        fullimage.Location = SecondScreen().Bounds.Location + New Point(100, 100)
 
         fullimage.Show()
 

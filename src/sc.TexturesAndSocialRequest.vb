@@ -239,12 +239,11 @@ Partial Public Class sc
         SocialRequest.StartPosition = FormStartPosition.Manual
         ' SecondScreen is simply the second display in the order the system reports them, or
         ' the only one when a single display is attached.
-        Dim targetScreen As Screen = SecondScreen()
         ' Offsets the screen's top-left corner 100 pixels upward. For example, bounds starting at
         ' (1920, 0) place the form at (1920, -100), so its top edge begins above that screen.
         ' StartPosition must already be Manual at this point, or Windows Forms ignores Location
         ' and positions the form itself.
-        SocialRequest.Location = targetScreen.Bounds.Location + New Point(0, -100)
+        SocialRequest.Location = SecondScreen().Bounds.Location + New Point(0, -100)
         ' Show is modeless, so the console stays usable while the request window is open. rmedia
         ' and rname are not passed here; the window reads whatever they hold.
         SocialRequest.Show()

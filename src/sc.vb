@@ -12,8 +12,7 @@ Partial Public Class sc
         ' SecondScreen is the second monitor, or the only one when a single screen is attached.
         ' Bounds.Location is in virtual-screen coordinates, so the 100, 100 offset is measured
         ' from that monitor's top-left corner.
-        Dim s2 As Screen = SecondScreen()
-        display.Location = s2.Bounds.Location + New Point(100, 100)
+        display.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         display.Show()
         ' This runs after display is shown, so warn2 stays up until the output window exists.
         warn2.Close()
@@ -75,8 +74,7 @@ Partial Public Class sc
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         strobe.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = SecondScreen()
-        strobe.Location = s2.Bounds.Location + New Point(100, 100)
+        strobe.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         strobe.Show()
     End Sub
 
@@ -119,8 +117,7 @@ Partial Public Class sc
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
         message.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = SecondScreen()
-        message.Location = s2.Bounds.Location + New Point(100, 100)
+        message.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         message.Show()
 
         ' songinfocheck runs only while the message is shown, and Button22 stops it when the
@@ -142,8 +139,7 @@ Partial Public Class sc
 
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         squareflash.StartPosition = FormStartPosition.Manual
-        Dim s2 As Screen = SecondScreen()
-        squareflash.Location = s2.Bounds.Location + New Point(100, 100)
+        squareflash.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         squareflash.Show()
     End Sub
 
@@ -203,8 +199,7 @@ Partial Public Class sc
             dancefloor.Panel35.BackColor = Panel2.BackColor
         End If
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim s3 As Screen = SecondScreen()
-        dancefloor.Location = s3.Bounds.Location + New Point(100, 100)
+        dancefloor.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         dancefloor.Show()
     End Sub
 
@@ -352,14 +347,12 @@ Partial Public Class sc
         ' Displays opened earlier are neither stopped nor closed, so several may run at once.
         If previous = 1 Then
             strobe.StartPosition = FormStartPosition.Manual
-            Dim s2 As Screen = SecondScreen()
-            strobe.Location = s2.Bounds.Location + New Point(100, 100)
+            strobe.Location = SecondScreen().Bounds.Location + New Point(100, 100)
             strobe.Show()
             strobe.strobetimer.Start()
         ElseIf previous = 2 Then
             squareflash.StartPosition = FormStartPosition.Manual
-            Dim s3 As Screen = SecondScreen()
-            squareflash.Location = s3.Bounds.Location + New Point(100, 100)
+            squareflash.Location = SecondScreen().Bounds.Location + New Point(100, 100)
             squareflash.Show()
             squareflash.squaretimer.Start()
         ElseIf previous = 3 Then
@@ -377,8 +370,7 @@ Partial Public Class sc
             ' Only dfmode changes on this path. The X-pattern panel colours are painted by
             ' Button29, not here.
             dancefloor.StartPosition = FormStartPosition.Manual
-            Dim s4 As Screen = SecondScreen()
-            dancefloor.Location = s4.Bounds.Location + New Point(100, 100)
+            dancefloor.Location = SecondScreen().Bounds.Location + New Point(100, 100)
             dancefloor.Show()
             dancefloor.Timer1.Start()
         End If

@@ -249,9 +249,8 @@ Again:
     Private Sub StrobeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrobeToolStripMenuItem1.Click
         strobe.StartPosition = FormStartPosition.Manual
         ' SecondScreen is the second monitor, or the only one when a single monitor is attached.
-        Dim screenspot As Screen = SecondScreen()
         ' StartPosition must be Manual before Show, or this Location is ignored.
-        strobe.Location = screenspot.Bounds.Location + New Point(100, 100)
+        strobe.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         strobe.Show()
         Me.Close()
     End Sub
@@ -264,8 +263,7 @@ Again:
 
     Private Sub DanceFloorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanceFloorToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim screenspot As Screen = SecondScreen()
-        dancefloor.Location = screenspot.Bounds.Location + New Point(100, 100)
+        dancefloor.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         dancefloor.Show()
         Me.Close()
     End Sub

@@ -271,11 +271,9 @@ Public Class strobe
 
     Private Sub SquareFlashToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SquareFlashToolStripMenuItem.Click
         squareflash.StartPosition = FormStartPosition.Manual
-        ' This local sc hides the form-level sc within this method. SecondScreen is the second
-        ' monitor, or the only one when a single screen is attached.
-        Dim sc As Screen = SecondScreen()
+        ' SecondScreen is the second monitor, or the only one when a single screen is attached.
         ' Places the window 100 px right and down from the second screen's top-left corner.
-        squareflash.Location = sc.Bounds.Location + New Point(100, 100)
+        squareflash.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         squareflash.Show()
         ' This window closes after the other is shown. Load here closes the other effect windows,
         ' so only one effect window is open at a time.
@@ -284,8 +282,7 @@ Public Class strobe
 
     Private Sub DanceFloorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanceFloorToolStripMenuItem.Click
         dancefloor.StartPosition = FormStartPosition.Manual
-        Dim sc As Screen = SecondScreen()
-        dancefloor.Location = sc.Bounds.Location + New Point(100, 100)
+        dancefloor.Location = SecondScreen().Bounds.Location + New Point(100, 100)
         dancefloor.Show()
         Me.Close()
     End Sub
