@@ -3,7 +3,7 @@ Public Class strobe
     ''' Index 1 to 8 of the last colour shown. It starts at 1 because Load shows Panel1, so the
     ''' first random pick already differs from the screen.
     ''' </summary>
-    Dim x As Integer = 1
+    Dim previous As Integer = 1
     ''' <summary>
     ''' Panel index 1 to 8 used in flash mode. It is set from outside this form.
     ''' </summary>
@@ -34,24 +34,24 @@ Public Class strobe
                 Me.BackColor = Color.Black
                 Exit Sub
             End If
-            Dim ix As Random = New Random()
+            Dim generator As Random = New Random()
             If sc.flash = 0 Then
-                Dim iy As Integer
+                Dim number As Integer
                 ' Redraws until the pick differs from the previous colour, so two presses in a row
                 ' never show the same panel. Next(1, 9) excludes 9, giving 1 to 8.
                 Do
-                    iy = ix.Next(1, 9)
-                Loop While iy = x
-                x = iy
+                    number = generator.Next(1, 9)
+                Loop While number = previous
+                previous = number
             End If
-            If x = 1 Then Me.BackColor = sc.Panel1.BackColor
-            If x = 2 Then Me.BackColor = sc.Panel2.BackColor
-            If x = 3 Then Me.BackColor = sc.Panel3.BackColor
-            If x = 4 Then Me.BackColor = sc.Panel4.BackColor
-            If x = 5 Then Me.BackColor = sc.Panel5.BackColor
-            If x = 6 Then Me.BackColor = sc.Panel6.BackColor
-            If x = 7 Then Me.BackColor = sc.Panel7.BackColor
-            If x = 8 Then Me.BackColor = sc.Panel8.BackColor
+            If previous = 1 Then Me.BackColor = sc.Panel1.BackColor
+            If previous = 2 Then Me.BackColor = sc.Panel2.BackColor
+            If previous = 3 Then Me.BackColor = sc.Panel3.BackColor
+            If previous = 4 Then Me.BackColor = sc.Panel4.BackColor
+            If previous = 5 Then Me.BackColor = sc.Panel5.BackColor
+            If previous = 6 Then Me.BackColor = sc.Panel6.BackColor
+            If previous = 7 Then Me.BackColor = sc.Panel7.BackColor
+            If previous = 8 Then Me.BackColor = sc.Panel8.BackColor
         End If
     End Sub
 
@@ -66,27 +66,27 @@ Public Class strobe
         If message.Visible = True Then message.Close()
         If squareflash.Visible = True Then squareflash.Close()
         If dancefloor.Visible = True Then dancefloor.Close()
-        ' Starts on the first palette colour, matching x = 1.
+        ' Starts on the first palette colour, matching previous = 1.
         Me.BackColor = sc.Panel1.BackColor
     End Sub
 
     Private Sub strobetimer_Tick(sender As Object, e As EventArgs) Handles strobetimer.Tick
-        Dim ix As Random = New Random()
-        Dim iy As Integer
+        Dim generator As Random = New Random()
+        Dim number As Integer
         ' Same redraw as on key press: each tick shows a different colour from the last. At the
         ' 200 ms interval set in the designer, that is five changes a second.
         Do
-            iy = ix.Next(1, 9)
-        Loop While iy = x
-        x = iy
-        If x = 1 Then Me.BackColor = sc.Panel1.BackColor
-        If x = 2 Then Me.BackColor = sc.Panel2.BackColor
-        If x = 3 Then Me.BackColor = sc.Panel3.BackColor
-        If x = 4 Then Me.BackColor = sc.Panel4.BackColor
-        If x = 5 Then Me.BackColor = sc.Panel5.BackColor
-        If x = 6 Then Me.BackColor = sc.Panel6.BackColor
-        If x = 7 Then Me.BackColor = sc.Panel7.BackColor
-        If x = 8 Then Me.BackColor = sc.Panel8.BackColor
+            number = generator.Next(1, 9)
+        Loop While number = previous
+        previous = number
+        If previous = 1 Then Me.BackColor = sc.Panel1.BackColor
+        If previous = 2 Then Me.BackColor = sc.Panel2.BackColor
+        If previous = 3 Then Me.BackColor = sc.Panel3.BackColor
+        If previous = 4 Then Me.BackColor = sc.Panel4.BackColor
+        If previous = 5 Then Me.BackColor = sc.Panel5.BackColor
+        If previous = 6 Then Me.BackColor = sc.Panel6.BackColor
+        If previous = 7 Then Me.BackColor = sc.Panel7.BackColor
+        If previous = 8 Then Me.BackColor = sc.Panel8.BackColor
     End Sub
 
     Private Sub Pic1_Tick(sender As Object, e As EventArgs) Handles Pic1.Tick
